@@ -17,6 +17,21 @@ Public Module CommonModule
     Public mStatColumns As StatColumns
     Public mReports As Reports
     Public frmMainForm As System.Windows.Forms.Form
+    ''' <summary>
+    ''' The schema version create_db writes in TEAMINFO under 'DBVersion'.
+    ''' </summary>
+    Public Const DB_VERSION As Integer = 1
+
+    ''' <summary>
+    ''' The folder of app.xml and FSMApp.log, in the user's application data; made if missing.
+    ''' </summary>
+    Public ReadOnly Property COMMON_APP_PATH() As String
+        Get
+            Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Football Stat Manager")
+            Directory.CreateDirectory(folder)
+            Return folder
+        End Get
+    End Property
 
     Public Sub getStatColumns()
         mStatColumns = StatColumns.GetNewStatColumns()
@@ -213,6 +228,30 @@ Public Module CommonModule
             Throw New WrongSportVersionException()
         End If
 
+        If dbOpen = True Then dbc.Close()
+    End Sub
+    ''' <summary>
+    ''' Brings a file whose schema version is older than DB_VERSION, or missing, up to it. Version 1
+    ''' is the first, so an older file only has the version recorded.
+    ''' </summary>
+    Private Sub UpdateDBVersion(ByVal dbc As VistaDBConnection)
+        Dim dbOpen As Boolean = False
+        If dbc.State <> ConnectionState.Open Then
+            dbOpen = True
+            dbc.Open()
+        End If
+        Dim cmd As New VistaDBCommand("Select ti_value from TEAMINFO where ti_name = @name", dbc)
+        cmd.Parameters.AddWithValue("@name", "DBVersion")
+        Dim version As Object = cmd.ExecuteScalar()
+        If version Is Nothing OrElse Val(version) < DB_VERSION Then
+            cmd = New VistaDBCommand("Delete from TEAMINFO where ti_name = @name", dbc)
+            cmd.Parameters.AddWithValue("@name", "DBVersion")
+            cmd.ExecuteNonQuery()
+            cmd = New VistaDBCommand("Insert into TEAMINFO (ti_name, ti_value) values (@name, @value)", dbc)
+            cmd.Parameters.AddWithValue("@name", "DBVersion")
+            cmd.Parameters.AddWithValue("@value", CStr(DB_VERSION))
+            cmd.ExecuteNonQuery()
+        End If
         If dbOpen = True Then dbc.Close()
     End Sub
 End Module

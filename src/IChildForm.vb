@@ -8,4 +8,5 @@ Public Interface IChildForm
     Property ChildFormManager() As ChildFormManager
     ReadOnly Property ToolStrip() As ToolStrip
     ReadOnly Property MultipleFormName() As String
+    ReadOnly Property Item(ByVal formName As String) As Boolean
 End Interface
