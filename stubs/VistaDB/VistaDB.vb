@@ -121,7 +121,11 @@ Namespace VistaDB.Provider
         Friend ReadOnly Inner As SqliteDataAdapter
 
         Public Sub New(ByVal sql As String, ByVal conn As VistaDBConnection)
-            Inner = New SqliteDataAdapter(VistaDBConnection.Translate(sql), conn.Inner)
+            Me.New(New VistaDBCommand(sql, conn))
+        End Sub
+
+        Public Sub New(ByVal selectCommand As VistaDBCommand)
+            Inner = New SqliteDataAdapter(selectCommand.Inner)
             AddHandler Inner.RowUpdated, AddressOf KeepNewKey
         End Sub
 
