@@ -65,12 +65,13 @@ Public Class ChildFormManager
 
             Dim FormType As Type = cf.GetType()
             ' For a single-instance form, an open form of the same type that IChildForm.Item
-            ' reports as a match is brought to the front instead. The caller's form is then
+            ' reports as matching the requested form's MultipleFormName is brought to the front
+            ' instead. The caller's form is then
             ' neither shown nor listed.
             For Each form In mChildFormList
                 If form.GetType Is cf.GetType Then
                     Dim IChildFormObj As IChildForm = DirectCast(form, IChildForm)
-                    If IChildFormObj.Item(IChildFormObj.MultipleFormName) Then
+                    If IChildFormObj.Item(ChildFormObj.MultipleFormName) Then
                         tmpForm = form
                         Exit For
                     End If

@@ -269,11 +269,12 @@ Partial Public Class frmGameStats
     End Property
 
     ''' <summary>
-    ''' This property is not part of IChildForm and always returns False.
+    ''' IChildForm.Item: True when formName is this form's MultipleFormName, so a second request
+    ''' brings this window to the front.
     ''' </summary>
-    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean
+    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.Item
         Get
-            Return False
+            Return formName = MultipleFormName
         End Get
     End Property
 

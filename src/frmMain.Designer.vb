@@ -24,6 +24,14 @@ Partial Class frmMain
         Me.mnuFileOpen = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFileSep1 = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuFileExit = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeam = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamPlayers = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamCoaches = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamOpponents = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamFields = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamSeasons = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamGames = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamPractices = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHelp = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHelpAbout = New System.Windows.Forms.ToolStripMenuItem()
         Me.dlgNew = New System.Windows.Forms.SaveFileDialog()
@@ -33,7 +41,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuHelp})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuTeam, Me.mnuHelp})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(984, 24)
@@ -63,6 +71,55 @@ Partial Class frmMain
         '
         Me.mnuFileExit.Name = "mnuFileExit"
         Me.mnuFileExit.Text = "E&xit"
+        '
+        'mnuTeam
+        '
+        Me.mnuTeam.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuTeamPlayers, Me.mnuTeamCoaches, Me.mnuTeamOpponents, Me.mnuTeamFields, Me.mnuTeamSeasons, Me.mnuTeamGames, Me.mnuTeamPractices})
+        Me.mnuTeam.Enabled = False
+        Me.mnuTeam.Name = "mnuTeam"
+        Me.mnuTeam.Text = "&Team"
+        '
+        'mnuTeamPlayers
+        '
+        Me.mnuTeamPlayers.Name = "mnuTeamPlayers"
+        Me.mnuTeamPlayers.Tag = DataViews.PlayerDataView
+        Me.mnuTeamPlayers.Text = "Players"
+        '
+        'mnuTeamCoaches
+        '
+        Me.mnuTeamCoaches.Name = "mnuTeamCoaches"
+        Me.mnuTeamCoaches.Tag = DataViews.CoachDataView
+        Me.mnuTeamCoaches.Text = "Coaches"
+        '
+        'mnuTeamOpponents
+        '
+        Me.mnuTeamOpponents.Name = "mnuTeamOpponents"
+        Me.mnuTeamOpponents.Tag = DataViews.OpponentDataView
+        Me.mnuTeamOpponents.Text = "Opponents"
+        '
+        'mnuTeamFields
+        '
+        Me.mnuTeamFields.Name = "mnuTeamFields"
+        Me.mnuTeamFields.Tag = DataViews.FieldDataView
+        Me.mnuTeamFields.Text = "Fields"
+        '
+        'mnuTeamSeasons
+        '
+        Me.mnuTeamSeasons.Name = "mnuTeamSeasons"
+        Me.mnuTeamSeasons.Tag = DataViews.GameTypeDataView
+        Me.mnuTeamSeasons.Text = "Seasons"
+        '
+        'mnuTeamGames
+        '
+        Me.mnuTeamGames.Name = "mnuTeamGames"
+        Me.mnuTeamGames.Tag = DataViews.GameDataView
+        Me.mnuTeamGames.Text = "Games"
+        '
+        'mnuTeamPractices
+        '
+        Me.mnuTeamPractices.Name = "mnuTeamPractices"
+        Me.mnuTeamPractices.Tag = DataViews.PracticeDataView
+        Me.mnuTeamPractices.Text = "Practices"
         '
         'mnuHelp
         '
@@ -111,6 +168,14 @@ Partial Class frmMain
     Friend WithEvents mnuFileOpen As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuFileSep1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuFileExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeam As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamPlayers As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamCoaches As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamOpponents As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamFields As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamSeasons As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamGames As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamPractices As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelpAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents dlgNew As System.Windows.Forms.SaveFileDialog

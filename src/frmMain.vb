@@ -22,6 +22,7 @@ Public Class frmMain
         If dlgNew.ShowDialog(Me) = DialogResult.OK Then
             mChildFormManager.CloseAllChildForms()
             DBConnection = NewDB(dlgNew.FileName)
+            SetFileMenus()
         End If
     End Sub
 
@@ -33,12 +34,27 @@ Public Class frmMain
             mChildFormManager.CloseAllChildForms()
             Try
                 DBConnection = OpenDB(dlgOpen.FileName)
+                SetFileMenus()
             Catch ex As WrongSportVersionException
                 MsgBox("This file is not a football team file.", MsgBoxStyle.Exclamation)
             Catch ex As ApplicationException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             End Try
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The record and stats menus need an open team file.
+    ''' </summary>
+    Private Sub SetFileMenus()
+        mnuTeam.Enabled = DBConnection IsNot Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Each Team item carries the DataViews value of the records it opens.
+    ''' </summary>
+    Private Sub mnuTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeamPlayers.Click, mnuTeamCoaches.Click, mnuTeamOpponents.Click, mnuTeamFields.Click, mnuTeamSeasons.Click, mnuTeamGames.Click, mnuTeamPractices.Click
+        mChildFormManager.AddChildForm(New frmDataViewer(CType(CType(sender, ToolStripMenuItem).Tag, DataViews)))
     End Sub
 
     Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click

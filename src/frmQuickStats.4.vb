@@ -166,11 +166,12 @@ Partial Public Class frmQuickStats
     End Property
 
     ''' <summary>
-    ''' This isn't part of IChildForm, and it returns False for every formName.
+    ''' IChildForm.Item: True when formName is this form's MultipleFormName, so a second request
+    ''' brings this window to the front.
     ''' </summary>
-    ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean
+    ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.Item
         Get
-            Return False
+            Return formName = MultipleFormName
         End Get
     End Property
 

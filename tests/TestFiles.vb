@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' A fresh team file in a folder of its own for each test, made through NewDB as File > New makes it.
 ''' </summary>
