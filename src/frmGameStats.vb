@@ -183,6 +183,125 @@ Partial Public Class frmGameStats
         End If
     End Sub
 
+    ''' <summary>
+    ''' A box's number into a stat; a blank box is 0.
+    ''' </summary>
+    Private Sub SetValue(ByRef field As Integer, ByVal text As String)
+        field = CInt(GetSingleValue(text))
+    End Sub
+
+    Private Function GetSingleValue(ByVal text As String) As Single
+        Return CSng(Val(text))
+    End Function
+
+    ''' <summary>
+    ''' Loads the chosen game and shows its quarter and overtime scores with each side's total.
+    ''' </summary>
+    Private Sub ShowGame()
+        If cmbGame.SelectedIndex <> -1 Then
+            mCurrentGame = New Game(CInt(cmbGame.SelectedValue), DBConnection)
+            With mCurrentGame
+                txtVisitor1.Text = .Visitor1
+                txtVisitor2.Text = .Visitor2
+                txtVisitor3.Text = .Visitor3
+                txtVisitor4.Text = .Visitor4
+                txtVisitorOT.Text = .VisitorOT
+                txtHome1.Text = .Home1
+                txtHome2.Text = .Home2
+                txtHome3.Text = .Home3
+                txtHome4.Text = .Home4
+                txtHomeOT.Text = .HomeOT
+                lblVisitorScore.Text = .Visitor1 + .Visitor2 + .Visitor3 + .Visitor4 + .VisitorOT
+                lblHomeScore.Text = .Home1 + .Home2 + .Home3 + .Home4 + .HomeOT
+            End With
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Saves the visitor quarters and overtime on the game and shows their total.
+    ''' </summary>
+    Private Sub UpdateVisitorScore()
+        With mCurrentGame
+            .Visitor1 = GetSingleValue(txtVisitor1.Text)
+            .Visitor2 = GetSingleValue(txtVisitor2.Text)
+            .Visitor3 = GetSingleValue(txtVisitor3.Text)
+            .Visitor4 = GetSingleValue(txtVisitor4.Text)
+            .VisitorOT = GetSingleValue(txtVisitorOT.Text)
+            .Update()
+            lblVisitorScore.Text = .Visitor1 + .Visitor2 + .Visitor3 + .Visitor4 + .VisitorOT
+        End With
+    End Sub
+
+    Private Sub UpdateHomeScore()
+        With mCurrentGame
+            .Home1 = GetSingleValue(txtHome1.Text)
+            .Home2 = GetSingleValue(txtHome2.Text)
+            .Home3 = GetSingleValue(txtHome3.Text)
+            .Home4 = GetSingleValue(txtHome4.Text)
+            .HomeOT = GetSingleValue(txtHomeOT.Text)
+            .Update()
+            lblHomeScore.Text = .Home1 + .Home2 + .Home3 + .Home4 + .HomeOT
+        End With
+    End Sub
+
+#End Region
+
+#Region "Load, choices and closing"
+    ''' <summary>
+    ''' Lists the games (date, vs. or @, opponent) and the players, shows the first of each with
+    ''' the offense panel.
+    ''' </summary>
+    Private Sub frmGameStats_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim games As New Games(DBConnection)
+        games.GetObjects()
+        Dim gameList As New List(Of ListItem)
+        If games.Items IsNot Nothing Then
+            For Each game As Game In games.Items
+                gameList.Add(New ListItem(game.ID, game.GameDate.ToShortDateString & " " & IIf(game.HomeTeam = True, "vs.", "@") & " " & game.OpponentName))
+            Next
+        End If
+        cmbGame.DisplayMember = "Display"
+        cmbGame.ValueMember = "Value"
+        cmbGame.DataSource = gameList
+
+        Dim players As New Players(DBConnection)
+        players.GetObjects()
+        Dim playerList As New List(Of ListItem)
+        If players.Items IsNot Nothing Then
+            For Each player As Player In players.Items
+                playerList.Add(New ListItem(player.ID, player.FirstName & " " & player.LastName))
+            Next
+        End If
+        cmbPlayer.DisplayMember = "Display"
+        cmbPlayer.ValueMember = "Value"
+        cmbPlayer.DataSource = playerList
+
+        ShowDataGridPanel(btnOffense)
+        ShowGame()
+        ShowStat()
+        ' The boxes start enabled; these bring them in line with the played boxes just shown.
+        chkOffPlayed_CheckedChanged(chkOffPlayed, EventArgs.Empty)
+        chkDefPlayed_CheckedChanged(chkDefPlayed, EventArgs.Empty)
+        chkSTPlayed_CheckedChanged(chkSTPlayed, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' A new game or player: the stat being edited is saved to the game and player it was loaded
+    ''' for, then the new choice is shown. A choice already shown (the player box raises two events
+    ''' for one pick) changes nothing.
+    ''' </summary>
+    Private Sub Selection_Changed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbGame.SelectionChangeCommitted, cmbPlayer.SelectionChangeCommitted, cmbPlayer.SelectedIndexChanged
+        If mCurrentStat Is Nothing OrElse cmbGame.SelectedIndex = -1 OrElse cmbPlayer.SelectedIndex = -1 Then Exit Sub
+        If mCurrentStat.GameID = CInt(cmbGame.SelectedValue) AndAlso mCurrentStat.PlayerID = CInt(cmbPlayer.SelectedValue) Then Exit Sub
+        UpdateStat()
+        If mCurrentGame.ID <> CInt(cmbGame.SelectedValue) Then ShowGame()
+        ShowStat()
+    End Sub
+
+    Private Sub frmGameStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        UpdateStat()
+        mChildFormManager.RemoveFormFromList(Me)
+    End Sub
 #End Region
 
     Private Sub txt3B_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRecYAC.TextChanged
@@ -308,10 +427,10 @@ Partial Public Class frmGameStats
 
 #Region "Done_Update"
     ''' <summary>
-    ''' Runs when focus leaves any of the four visitor quarter boxes. It does nothing until a game
-    ''' is loaded.
+    ''' Runs when focus leaves any of the visitor quarter or overtime boxes. It does nothing until a
+    ''' game is loaded.
     ''' </summary>
-    Private Sub VisitorInningLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVisitor1.Leave, txtVisitor2.Leave, txtVisitor3.Leave, txtVisitor4.Leave
+    Private Sub VisitorInningLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVisitor1.Leave, txtVisitor2.Leave, txtVisitor3.Leave, txtVisitor4.Leave, txtVisitorOT.Leave
         If Not mCurrentGame Is Nothing Then
             Dim InningValue As Integer
             Dim InningControl As TextBox
@@ -339,10 +458,10 @@ Partial Public Class frmGameStats
     End Sub
 
     ''' <summary>
-    ''' Same rules as VisitorInningLeave, applied to the home quarter boxes and ending in
-    ''' UpdateHomeScore.
+    ''' Same rules as VisitorInningLeave, applied to the home quarter and overtime boxes and ending
+    ''' in UpdateHomeScore.
     ''' </summary>
-    Private Sub HomeInningLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHome1.Leave, txtHome2.Leave, txtHome3.Leave, txtHome4.Leave
+    Private Sub HomeInningLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHome1.Leave, txtHome2.Leave, txtHome3.Leave, txtHome4.Leave, txtHomeOT.Leave
         If Not mCurrentGame Is Nothing Then
             Dim InningValue As Integer
             Dim InningControl As TextBox
@@ -375,7 +494,7 @@ Partial Public Class frmGameStats
     ''' Turns the offense boxes on or off together. Turning them off keeps their text, and
     ''' UpdateStat still saves it.
     ''' </summary>
-    Private Sub chkOffPlayed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkOffPlayed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOffPlayed.CheckedChanged
         If chkOffPlayed.Checked Then
             txtPen.Enabled = True
             txtPenYds.Enabled = True
@@ -441,7 +560,7 @@ Partial Public Class frmGameStats
     ''' <summary>
     ''' cmbDefSacks is toggled with txtDefSacks because together they form one sack value.
     ''' </summary>
-    Private Sub chkDefPlayed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkDefPlayed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDefPlayed.CheckedChanged
         If chkDefPlayed.Checked Then
             txtDefSolo.Enabled = True
             txtDefAst.Enabled = True
@@ -478,7 +597,7 @@ Partial Public Class frmGameStats
     ''' The special teams boxes follow the same rule: disabling keeps their text, and it is still
     ''' saved.
     ''' </summary>
-    Private Sub chkSTPlayed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkSTPlayed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSTPlayed.CheckedChanged
         If chkSTPlayed.Checked Then
             txtSTKR.Enabled = True
             txtSTKRYds.Enabled = True

@@ -32,6 +32,8 @@ Partial Class frmMain
         Me.mnuTeamSeasons = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTeamGames = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTeamPractices = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuStatsGameStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHelp = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHelpAbout = New System.Windows.Forms.ToolStripMenuItem()
         Me.dlgNew = New System.Windows.Forms.SaveFileDialog()
@@ -41,7 +43,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuTeam, Me.mnuHelp})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuTeam, Me.mnuStats, Me.mnuHelp})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(984, 24)
@@ -121,6 +123,18 @@ Partial Class frmMain
         Me.mnuTeamPractices.Tag = DataViews.PracticeDataView
         Me.mnuTeamPractices.Text = "Practices"
         '
+        'mnuStats
+        '
+        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuStatsGameStats})
+        Me.mnuStats.Enabled = False
+        Me.mnuStats.Name = "mnuStats"
+        Me.mnuStats.Text = "&Stats"
+        '
+        'mnuStatsGameStats
+        '
+        Me.mnuStatsGameStats.Name = "mnuStatsGameStats"
+        Me.mnuStatsGameStats.Text = "&Game Stats"
+        '
         'mnuHelp
         '
         Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHelpAbout})
@@ -176,6 +190,8 @@ Partial Class frmMain
     Friend WithEvents mnuTeamSeasons As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTeamGames As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTeamPractices As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatsGameStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelpAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents dlgNew As System.Windows.Forms.SaveFileDialog

@@ -48,6 +48,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub SetFileMenus()
         mnuTeam.Enabled = DBConnection IsNot Nothing
+        mnuStats.Enabled = DBConnection IsNot Nothing
     End Sub
 
     ''' <summary>
@@ -55,6 +56,10 @@ Public Class frmMain
     ''' </summary>
     Private Sub mnuTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeamPlayers.Click, mnuTeamCoaches.Click, mnuTeamOpponents.Click, mnuTeamFields.Click, mnuTeamSeasons.Click, mnuTeamGames.Click, mnuTeamPractices.Click
         mChildFormManager.AddChildForm(New frmDataViewer(CType(CType(sender, ToolStripMenuItem).Tag, DataViews)))
+    End Sub
+
+    Private Sub mnuStatsGameStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStatsGameStats.Click
+        mChildFormManager.AddChildForm(New frmGameStats())
     End Sub
 
     Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click

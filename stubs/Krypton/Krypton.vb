@@ -271,17 +271,19 @@ Namespace ComponentFactory.Krypton.Toolkit
     End Class
 
     ''' <summary>
-    ''' A group with its primary heading shown in a bar above its Panel.
+    ''' A group with its primary heading, then its secondary heading, shown in bars above its Panel.
     ''' </summary>
     Public Class KryptonHeaderGroup
         Inherits KryptonGroup
 
         Private ReadOnly mHeader As New Label With {.Dock = DockStyle.Top, .Height = 22, .Font = New Font(SystemFonts.DefaultFont, FontStyle.Bold)}
+        Private ReadOnly mSecondHeader As New Label With {.Dock = DockStyle.Top, .Height = 18}
 
         Public Sub New()
+            Controls.Add(mSecondHeader)
             Controls.Add(mHeader)
             ValuesPrimary = New HeaderValues(mHeader)
-            ValuesSecondary = New HeaderValues(New Label)
+            ValuesSecondary = New HeaderValues(mSecondHeader)
         End Sub
         Public ReadOnly Property ValuesPrimary As HeaderValues
         Public ReadOnly Property ValuesSecondary As HeaderValues
