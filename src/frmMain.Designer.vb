@@ -34,6 +34,8 @@ Partial Class frmMain
         Me.mnuTeamPractices = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStatsGameStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuStatsQuickStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuStatsTeamStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHelp = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHelpAbout = New System.Windows.Forms.ToolStripMenuItem()
         Me.dlgNew = New System.Windows.Forms.SaveFileDialog()
@@ -125,7 +127,7 @@ Partial Class frmMain
         '
         'mnuStats
         '
-        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuStatsGameStats})
+        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuStatsGameStats, Me.mnuStatsQuickStats, Me.mnuStatsTeamStats})
         Me.mnuStats.Enabled = False
         Me.mnuStats.Name = "mnuStats"
         Me.mnuStats.Text = "&Stats"
@@ -134,6 +136,16 @@ Partial Class frmMain
         '
         Me.mnuStatsGameStats.Name = "mnuStatsGameStats"
         Me.mnuStatsGameStats.Text = "&Game Stats"
+        '
+        'mnuStatsQuickStats
+        '
+        Me.mnuStatsQuickStats.Name = "mnuStatsQuickStats"
+        Me.mnuStatsQuickStats.Text = "&Quick Stats"
+        '
+        'mnuStatsTeamStats
+        '
+        Me.mnuStatsTeamStats.Name = "mnuStatsTeamStats"
+        Me.mnuStatsTeamStats.Text = "&Team Stats"
         '
         'mnuHelp
         '
@@ -192,6 +204,8 @@ Partial Class frmMain
     Friend WithEvents mnuTeamPractices As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStatsGameStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatsQuickStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatsTeamStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelpAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents dlgNew As System.Windows.Forms.SaveFileDialog

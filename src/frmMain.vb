@@ -62,6 +62,14 @@ Public Class frmMain
         mChildFormManager.AddChildForm(New frmGameStats())
     End Sub
 
+    Private Sub mnuStatsQuickStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStatsQuickStats.Click
+        mChildFormManager.AddChildForm(New frmQuickStats())
+    End Sub
+
+    Private Sub mnuStatsTeamStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStatsTeamStats.Click
+        mChildFormManager.AddChildForm(New frmTeamStats())
+    End Sub
+
     Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click
         Me.Close()
     End Sub

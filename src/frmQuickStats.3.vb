@@ -3,11 +3,11 @@ Partial Public Class frmQuickStats
     Implements IChildForm
 
 #Region "Event Handlers"
-    Private Sub frmQuickStats_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmQuickStats_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Takes this form off the child-form manager's list once it is closed.
         mChildFormManager.RemoveFormFromList(Me)
     End Sub
-    Private Sub frmQuickStats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmQuickStats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The offense panel is the one shown when the form opens.
         ShowDataGridPanel(btnOffense)
         ' The filter needs the connection before ShowFilter runs.

@@ -2,11 +2,14 @@ Partial Public Class frmTeamStats
     Inherits System.Windows.Forms.Form
     Implements IChildForm
 
+    Private mStats As StatViewCollection
+    Private mChildFormManager As ChildFormManager
+
     ''' <summary>
     ''' Takes this form off the child form manager's list as it closes, so the manager no longer
     ''' holds a closed form.
     ''' </summary>
-    Private Sub frmTeamStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmTeamStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         mChildFormManager.RemoveFormFromList(Me)
     End Sub
 
@@ -14,7 +17,7 @@ Partial Public Class frmTeamStats
     ''' Order matters here: the filter gets its connection before it is shown, and ShowNulls is set
     ''' before the first RefreshData so the initial load already uses it.
     ''' </summary>
-    Private Sub frmTeamStats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmTeamStats_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Filter1.DBConn = DBConnection
         Filter1.ShowFilter()
         ' The offense panel is the one shown when the form opens.
@@ -59,13 +62,91 @@ Partial Public Class frmTeamStats
     ''' <summary>
     ''' Any filter change rebuilds the collection and rebinds all three grids.
     ''' </summary>
-    Private Sub Filter1_FilterChanged()
+    Private Sub Filter1_FilterChanged() Handles Filter1.FilterChanged
         RefreshData()
     End Sub
 
-    Private Sub btnOffense_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOffense_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOffense.Click
         ShowDataGridPanel(btnOffense)
     End Sub
+
+    Private Sub btnDefense_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDefense.Click
+        ShowDataGridPanel(btnDefense)
+    End Sub
+
+    Private Sub btnST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnST.Click
+        ShowDataGridPanel(btnST)
+    End Sub
+
+    ''' <summary>
+    ''' Shows only the grid panel for the given button, filling the holder; the other two are hidden.
+    ''' </summary>
+    Private Sub ShowDataGridPanel(ByVal btn As ComponentFactory.Krypton.Toolkit.KryptonCheckButton)
+        If btn Is btnOffense Then
+            pnlOffenseGridPanel.Dock = DockStyle.Fill
+            pnlOffenseGridPanel.Visible = True
+            pnlOffenseGridPanel.BringToFront()
+            pnlDefenseGridPanel.Visible = False
+            pnlSTGridPanel.Visible = False
+        ElseIf btn Is btnDefense Then
+            pnlDefenseGridPanel.Dock = DockStyle.Fill
+            pnlDefenseGridPanel.Visible = True
+            pnlDefenseGridPanel.BringToFront()
+            pnlOffenseGridPanel.Visible = False
+            pnlSTGridPanel.Visible = False
+        ElseIf btn Is btnST Then
+            pnlSTGridPanel.Dock = DockStyle.Fill
+            pnlSTGridPanel.Visible = True
+            pnlSTGridPanel.BringToFront()
+            pnlOffenseGridPanel.Visible = False
+            pnlDefenseGridPanel.Visible = False
+        End If
+    End Sub
+
+#Region "IChildForm"
+    Public ReadOnly Property AllowMultiple() As Boolean Implements IChildForm.AllowMultiple
+        Get
+            Return False
+        End Get
+    End Property
+
+    Public Property ChildFormManager() As ChildFormManager Implements IChildForm.ChildFormManager
+        Get
+            Return mChildFormManager
+        End Get
+        Set(ByVal value As ChildFormManager)
+            mChildFormManager = value
+        End Set
+    End Property
+
+    Public ReadOnly Property DisplayName() As String Implements IChildForm.DisplayName
+        Get
+            Return Me.Text
+        End Get
+    End Property
+
+    Public ReadOnly Property MultipleFormName() As String Implements IChildForm.MultipleFormName
+        Get
+            Return Nothing
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when formName is this form's MultipleFormName, so a second request brings this window
+    ''' to the front.
+    ''' </summary>
+    Public ReadOnly Property Item(ByVal formName As String) As Boolean Implements IChildForm.Item
+        Get
+            Return formName = MultipleFormName
+        End Get
+    End Property
+
+    Public ReadOnly Property ToolStrip() As System.Windows.Forms.ToolStrip Implements IChildForm.ToolStrip
+        Get
+            Return Nothing
+        End Get
+    End Property
+#End Region
 
     Friend WithEvents PassYds As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PassYPG As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -38,13 +38,6 @@ Public Class GameStatsTests
         Return window
     End Function
 
-    ''' <summary>
-    ''' Raises a control's event as the user's action would, e.g. OnLeave when focus leaves a box.
-    ''' </summary>
-    Private Sub Raise(ByVal target As Control, ByVal method As String)
-        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
-    End Sub
-
     Private Function SavedStat(ByVal window As frmGameStats, ByVal player As Integer) As Stat
         Return New Stat(CInt(window.cmbGame.SelectedValue), player, DBConnection)
     End Function

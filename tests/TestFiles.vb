@@ -19,6 +19,13 @@ Public Module TestFiles
         Return New VistaDBCommand(sql, conn).ExecuteScalar()
     End Function
 
+    ''' <summary>
+    ''' Raises a control's event as the user's action would, e.g. OnLeave when focus leaves a box.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Control, ByVal method As String)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
+
     Public Sub Execute(ByVal conn As VistaDBConnection, ByVal sql As String)
         Dim cmd As New VistaDBCommand(sql, conn)
         cmd.ExecuteNonQuery()
