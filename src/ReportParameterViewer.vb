@@ -14,11 +14,11 @@ Public Class ReportParameterViewer
     ''' Date parameter keeps whatever Value it already has, and any type not listed here throws.
     ''' </summary>
     Public Sub SetParameterValue()
-        If (mReportParameter.ParameterType = ReportParameter.ParameterTypes.Bool) Then
+        If (mReportParameter.ParameterType = ReportParameter.ReportParameterType.BooleanType) Then
             mReportParameter.Value = chkValue.Checked
-        ElseIf (mReportParameter.ParameterType = ReportParameter.ParameterTypes.Date) Then
+        ElseIf (mReportParameter.ParameterType = ReportParameter.ReportParameterType.DateType) Then
             'do nothing
-        ElseIf (mReportParameter.ParameterType = ReportParameter.ParameterTypes.StatColumn) Then
+        ElseIf (mReportParameter.ParameterType = ReportParameter.ReportParameterType.StatColumnType) Then
             ' Spacer and heading rows carry the value "-1", so picking one of them passes "-1" on
             ' as the column.
             mReportParameter.Value = DirectCast(cmbStats.SelectedItem, ListItem).Value
@@ -30,7 +30,7 @@ Public Class ReportParameterViewer
             ElseIf mReportParameter.Value = "FInn" Then
                 mReportParameter.Value = "FInnString"
             End If
-        ElseIf (mReportParameter.ParameterType = ReportParameter.ParameterTypes.GameChooser) Then
+        ElseIf (mReportParameter.ParameterType = ReportParameter.ReportParameterType.GameChooserType) Then
             ' This needs a selected game. ShowReportParameter selects the first game only when at
             ' least one exists.
             mReportParameter.Value = DirectCast(cmbGameChooser.SelectedItem, ListItem).Value
@@ -86,16 +86,16 @@ Public Class ReportParameterViewer
     ''' </summary>
     Public Sub ShowReportParameter()
         Label1.Text = mReportParameter.DisplayName & ":"
-        If mReportParameter.ParameterType = ReportParameter.ParameterTypes.Bool Then
+        If mReportParameter.ParameterType = ReportParameter.ReportParameterType.BooleanType Then
             chkValue.Visible = True
             pnlBoolPanel.Visible = True
             pnlBoolPanel.Dock = DockStyle.Fill
-        ElseIf mReportParameter.ParameterType = ReportParameter.ParameterTypes.StatColumn Then
+        ElseIf mReportParameter.ParameterType = ReportParameter.ReportParameterType.StatColumnType Then
             pnlStatColumns.Visible = True
             pnlStatColumns.Dock = DockStyle.Fill
             FillStats()
 
-        ElseIf mReportParameter.ParameterType = ReportParameter.ParameterTypes.GameChooser Then
+        ElseIf mReportParameter.ParameterType = ReportParameter.ReportParameterType.GameChooserType Then
             Dim li As ListItem
             pnlGameChooser.Visible = True
             pnlGameChooser.Dock = DockStyle.Fill

@@ -256,6 +256,7 @@ Public Class ReportParameter
         HiddenType = 1
         StatColumnType = 2
         GameChooserType = 3
+        DateType = 4
     End Enum
 
     Private mParameterName As String

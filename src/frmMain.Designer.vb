@@ -36,6 +36,7 @@ Partial Class frmMain
         Me.mnuStatsGameStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStatsQuickStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStatsTeamStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuStatsReports = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHelp = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuHelpAbout = New System.Windows.Forms.ToolStripMenuItem()
         Me.dlgNew = New System.Windows.Forms.SaveFileDialog()
@@ -127,7 +128,7 @@ Partial Class frmMain
         '
         'mnuStats
         '
-        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuStatsGameStats, Me.mnuStatsQuickStats, Me.mnuStatsTeamStats})
+        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuStatsGameStats, Me.mnuStatsQuickStats, Me.mnuStatsTeamStats, Me.mnuStatsReports})
         Me.mnuStats.Enabled = False
         Me.mnuStats.Name = "mnuStats"
         Me.mnuStats.Text = "&Stats"
@@ -146,6 +147,11 @@ Partial Class frmMain
         '
         Me.mnuStatsTeamStats.Name = "mnuStatsTeamStats"
         Me.mnuStatsTeamStats.Text = "&Team Stats"
+        '
+        'mnuStatsReports
+        '
+        Me.mnuStatsReports.Name = "mnuStatsReports"
+        Me.mnuStatsReports.Text = "&Reports"
         '
         'mnuHelp
         '
@@ -206,6 +212,7 @@ Partial Class frmMain
     Friend WithEvents mnuStatsGameStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStatsQuickStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStatsTeamStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatsReports As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelpAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents dlgNew As System.Windows.Forms.SaveFileDialog

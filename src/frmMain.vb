@@ -9,6 +9,7 @@ Public Class frmMain
         frmMainForm = Me
         mAppSettings = AppSettings.OpenSettings()
         getStatColumns()
+        GetReports()
         mChildFormManager = New ChildFormManager()
         mChildFormManager.Setup(Me, KryptonManager1)
         AddHandler System.Windows.Forms.Application.ThreadException, AddressOf Application_ThreadException
@@ -68,6 +69,10 @@ Public Class frmMain
 
     Private Sub mnuStatsTeamStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStatsTeamStats.Click
         mChildFormManager.AddChildForm(New frmTeamStats())
+    End Sub
+
+    Private Sub mnuStatsReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStatsReports.Click
+        mChildFormManager.AddChildForm(New frmReports())
     End Sub
 
     Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click
