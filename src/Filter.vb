@@ -189,6 +189,7 @@ Public Class Filter
 
         If mShowGroupBy = True Then
             cmbGroupBy.Items.Clear()
+            Me.GroupByPanel.Visible = True
 
             ' mStatViewFilter was just replaced, so this reads the GroupBy that a new
             ' StatViewFilter starts with.

@@ -80,6 +80,10 @@ Public Class Player : Inherits AppObject
     End Sub
 
     Public Overrides Sub Delete()
+        ' The player's stats are deleted with him, as Players.DeleteWarningString tells the user.
+        Dim cmd As New VistaDBCommand("Delete from Stats where st_Player_id = @id", mConnection)
+        cmd.Parameters.AddWithValue("@id", ID)
+        cmd.ExecuteNonQuery()
         ' This marks the row as deleted, and the adapter call below sends the DELETE.
         mDataRow.Delete()
         Dim qRows(0) As DataRow

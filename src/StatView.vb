@@ -68,14 +68,7 @@ Public Class StatView
     Dim mRushLost As Integer
     Dim mRecRec As Integer
     Dim mRecYds As Integer
-    ''' <summary>
-    ''' RecYPC stays Single in both field and property, unlike RecYPG just below.
-    ''' </summary>
     Dim mRecYPC As Single
-    ''' <summary>
-    ''' Held as Single, but the RecYPG property only reads and writes whole numbers. The
-    ''' fraction part is therefore always zero.
-    ''' </summary>
     Dim mRecYPG As Single
     Dim mRecLong As Integer
     Dim mRecYAC As Integer
@@ -568,19 +561,12 @@ Public Class StatView
         End Set
     End Property
 
-    ''' <summary>
-    ''' Exposed as Integer over a Single field. Whole numbers up to 16,777,216 come back
-    ''' exactly. Above that, Single drops low bits, so 16,777,217 reads back as 16,777,216.
-    ''' </summary>
-    Public Property RecYPG() As Integer
+    Public Property RecYPG() As Single
         Get
-            ' CInt rounds half to even, so 12.5 would give 12 and 13.5 would give 14. mRecYPG
-            ' is only assigned from whole numbers in the setter, though, so no rounding
-            ' happens through this class.
-            Return CInt(mRecYPG)
+            Return mRecYPG
         End Get
-        Set(ByVal value As Integer)
-            mRecYPG = CSng(value)
+        Set(ByVal value As Single)
+            mRecYPG = value
         End Set
     End Property
 

@@ -9,10 +9,10 @@ Public Class StatViewCollection
     Inherits List(Of StatView)
 
     ''' <summary>
-    ''' The StatView figures read from the Stats column of the same name with "st_" before it (G
-    ''' counts the rows with st_G = 1). Those in Longs keep the maximum, the others are summed.
+    ''' The StatView figures read from the Stats column of the same name with "st_" before it. Those
+    ''' in Longs keep the maximum, the others are summed. G is set apart: the games played, each once.
     ''' </summary>
-    Private Shared ReadOnly Figures As String() = ("G Pen PenYds " &
+    Private Shared ReadOnly Figures As String() = ("Pen PenYds " &
         "PassAtt PassComp PassYds PassTD PassINT PassSck PassYL PassLong PassFD PassPAT " &
         "RushYds RushAtt RushTD RushLong RushFD RushPAT RushFum RushLost " &
         "RecRec RecYds RecLong RecYAC RecTD RecDrops RecAtt RecFD RecPAT " &
@@ -59,23 +59,34 @@ Public Class StatViewCollection
         End If
         Dim choices As Dictionary(Of String, Integer) = GameChoices(filter)
         choices.Add("st_Player_id", filter.PlayerID)
+        ' The different games (st_G = 1) of each line, and of all lines for the totals row.
+        Dim played As New Dictionary(Of StatView, HashSet(Of Integer))
+        Dim allPlayed As New HashSet(Of Integer)
         For Each row As DataRow In Query(StatsSql, choices, filter).Rows
-            AddFigures(GroupOf(groups, row, key, filter.GroupBy),
-                       Function(name) If(name = "G", If(CheckDBNullInt(row("st_G")) = 1, 1, 0), Number(row("st_" & name))))
+            Dim view As StatView = GroupOf(groups, row, key, filter.GroupBy)
+            AddFigures(view, Function(name) Number(row("st_" & name)))
+            If Not played.ContainsKey(view) Then played.Add(view, New HashSet(Of Integer))
+            If CheckDBNullInt(row("st_G")) = 1 Then
+                played(view).Add(CInt(row("ga_id")))
+                allPlayed.Add(CInt(row("ga_id")))
+            End If
         Next
         AddRange(groups.Values)
         For Each view As StatView In Me
+            If played.ContainsKey(view) Then view.G = played(view).Count
             Derive(view)
         Next
         If ShowTotalRow Then
-            Dim total As New StatView With {.DisplayString = "Total", .SortOrder = 1}
+            Dim total As New StatView With {.DisplayString = "Total", .SortOrder = 1, .G = allPlayed.Count}
             For Each view As StatView In groups.Values
                 AddFigures(total, Function(name) CDbl(CallByName(view, name, CallType.Get)))
             Next
             Derive(total)
             Add(total)
         End If
-        Sort(New StatViewComparer(filter.SortString, If(filter.SortAscending, ListSortDirection.Ascending, ListSortDirection.Descending), filter.GroupBy))
+        ' With no sort chosen the lines go ascending by the grouping; a chosen sort keeps its direction.
+        Sort(New StatViewComparer(filter.SortString, If(filter.SortAscending OrElse filter.SortString = "",
+            ListSortDirection.Ascending, ListSortDirection.Descending), filter.GroupBy))
     End Sub
 
     ''' <summary>

@@ -300,6 +300,11 @@ Partial Public Class frmGameStats
 
     Private Sub frmGameStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         UpdateStat()
+        ' A score typed just before closing has had no Leave to save it.
+        If mCurrentGame IsNot Nothing Then
+            UpdateVisitorScore()
+            UpdateHomeScore()
+        End If
         mChildFormManager.RemoveFormFromList(Me)
     End Sub
 #End Region

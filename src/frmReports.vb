@@ -124,6 +124,7 @@ Public Class frmReports
             Next
             dgvResults.DataSource = stats
         End If
+        dgvResults.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
     End Sub
 
     Private Sub AddColumn(ByVal propertyName As String, ByVal header As String)

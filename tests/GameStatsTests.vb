@@ -134,6 +134,17 @@ Public Class GameStatsTests
         window.Close()
     End Sub
 
+    <Fact>
+    Public Sub AScoreTypedJustBeforeClosingIsSaved()
+        Dim window As frmGameStats = OpenWindow()
+        Dim id As Integer = CInt(window.cmbGame.SelectedValue)
+        window.txtVisitorOT.Text = "3"
+        window.txtHome4.Text = "7"
+        window.Close()
+        Assert.Equal(3L, CLng(Scalar(DBConnection, "Select ga_VisitorOT from Games where ga_id = " & id)))
+        Assert.Equal(7L, CLng(Scalar(DBConnection, "Select ga_Home4 from Games where ga_id = " & id)))
+    End Sub
+
     ''' <summary>
     ''' Runs an action that shows a message box, closes the box, and returns its text.
     ''' </summary>

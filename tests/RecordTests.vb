@@ -46,6 +46,28 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAPlayerDeletesHisStatsOnly()
+        Dim conn As VistaDBConnection = NewTeamFile()
+        Dim list As New Players(conn)
+        For Each n As String In {"Able", "Baker"}
+            Dim p As New Player(conn)
+            p.NewPlayer()
+            p.LastName = n
+            p.Update()
+        Next
+        list.GetObjects()
+        Dim able As Integer = list.Item(0).ID
+        Dim baker As Integer = list.Item(1).ID
+        For Each stat As Integer() In {({1, able}), ({2, able}), ({1, baker})}
+            Dim s As New Stat(stat(0), stat(1), conn)
+            s.Update()
+        Next
+        list.DeleteObject(able)
+        Assert.Equal(0L, CLng(Scalar(conn, "Select count(*) from Stats where st_Player_id = " & able)))
+        Assert.Equal(1L, CLng(Scalar(conn, "Select count(*) from Stats where st_Player_id = " & baker)))
+    End Sub
+
+    <Fact>
     Public Sub CoachesByLastName()
         Dim conn As VistaDBConnection = NewTeamFile()
         AddListEditDelete(New Coaches(conn),

@@ -75,6 +75,39 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub GroupByShowsForAReportWithItAfterOneWithout()
+        Dim conn As VistaDBConnection = NewTeamFile()
+        ' Special Teams in a Game lists the games to choose from.
+        Dim g As New Game(conn)
+        g.NewGame()
+        g.Update()
+        Dim window As frmReports = OpenReports(conn)
+        window.lstReports.SelectedIndex = 0
+        Assert.False(window.Filter1.GroupByPanel.Visible)
+        window.lstReports.SelectedIndex = 2
+        Assert.True(window.Filter1.GroupByPanel.Visible)
+        window.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ASecondRunSizesTheColumnsToTheirCells()
+        Dim conn As VistaDBConnection = NewTeamFile()
+        Dim g As New Game(conn)
+        g.NewGame()
+        g.GameDate = #9/12/2026#
+        g.Update()
+        AddPlayer(conn, "Able", g.ID, 0)
+        Dim window As frmReports = OpenReports(conn)
+        window.lstReports.SelectedIndex = 0
+        window.btnRun.PerformClick()
+        AddPlayer(conn, "Bartholomew-Fitzgerald", g.ID, 0)
+        window.btnRun.PerformClick()
+        Dim longest As Integer = TextRenderer.MeasureText("Pat Bartholomew-Fitzgerald", window.dgvResults.Font).Width
+        Assert.True(window.dgvResults.Columns(0).Width >= longest)
+        window.Close()
+    End Sub
+
+    <Fact>
     Public Sub ItemsByTypeMatchesBothTypeAndDataType()
         Dim reports As New Reports()
         reports.Items.Add(New Report With {.ReportName = "a", .ReportType = ReportType.Report, .DataType = ReportDataType.OffensiveStat})
@@ -141,5 +174,18 @@ Public Class ReportTests
         Assert.DoesNotContain(True, chooser.OffenseColumnDisplay)
         CType(panel.Controls(2), CheckBox).Checked = True
         Assert.True(chooser.DefenseColumnDisplay(2))
+    End Sub
+
+    <Fact>
+    Public Sub FieldChooserCaptionsAreWhole()
+        NewTeamFile()
+        Dim panel As New Panel()
+        Dim chooser As New ReportFieldChooser()
+        chooser.Control = panel
+        chooser.StatsToShow = ReportFieldChooser.StatTypesToShow.ShowSpecialTeamOnly
+        chooser.Draw()
+        For Each box As CheckBox In panel.Controls
+            Assert.True(box.Width > TextRenderer.MeasureText(box.Text, box.Font).Width, box.Text)
+        Next
     End Sub
 End Class

@@ -233,8 +233,33 @@ Public Class StatViewCollectionTests
             f.SortAscending = False
         End Sub, True)))
         Dim total As StatView = up(2)
-        Assert.Equal({3UI, 300UI, 40UI, 30UI}, {total.G, CUInt(total.PassYds), CUInt(total.PassLong), CUInt(total.RecLong)})
-        Assert.Equal({1.5F, 100.0F}, {total.DefSack, total.PassYPG})
+        ' Games 1 and 2 were played, game 1 by both.
+        Assert.Equal({2UI, 300UI, 40UI, 30UI}, {total.G, CUInt(total.PassYds), CUInt(total.PassLong), CUInt(total.RecLong)})
+        Assert.Equal({1.5F, 150.0F}, {total.DefSack, total.PassYPG})
         Assert.Equal({415, 8 + 24}, {total.Yds, total.Pts})
+    End Sub
+
+    <Fact>
+    Public Sub WithNoSortChosenTheLinesGoAscendingByTheGrouping()
+        Dim conn As VistaDBConnection = Team()
+        ' A new filter: SortAscending False, SortString empty.
+        Assert.Equal({"Bob Kay", "Ann Lee"}, Labels(Rows(conn, GroupBy.ByPlayer, Sub(f) f.SortAscending = False)))
+        Assert.Equal({#9/6/2025#, #3/14/2026#, #3/21/2026 7:00:00 PM#}, Dates(Rows(conn, GroupBy.ByGame, Sub(f) f.SortAscending = False)))
+    End Sub
+
+    <Fact>
+    Public Sub GCountsEachGamePlayedOnceInALine()
+        Dim conn As VistaDBConnection = Team()
+        ' Ann and Bob both played game 1; Bob's catch in game 3 is not a game played.
+        Assert.Equal(1UI, Rows(conn, GroupBy.ByGame)(0).G)
+        Assert.Equal({1UI, 1UI}, Rows(conn, GroupBy.BySeason).Select(Function(v) v.G).ToArray())
+        Dim all As StatView = Rows(conn, GroupBy.None)(0)
+        Assert.Equal({2.0F, 150.0F}, {CSng(all.G), all.PassYPG})
+    End Sub
+
+    <Fact>
+    Public Sub RecYPGKeepsItsFraction()
+        ' 65 receiving yards in 2 games.
+        Assert.Equal(32.5F, Rows(Team(), GroupBy.None)(0).RecYPG)
     End Sub
 End Class

@@ -152,6 +152,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public Sub New()
             Values = New ContentValues(Me)
+            AutoSize = True
         End Sub
         Public ReadOnly Property Values As ContentValues
         Public Property LabelStyle As LabelStyle
