@@ -16,6 +16,14 @@ Public Class ReportTests
         Return window
     End Function
 
+    Private Function AddGame(ByVal conn As VistaDBConnection) As Game
+        Dim g As New Game(conn)
+        g.NewGame()
+        g.GameDate = #9/12/2026#
+        g.Update()
+        Return g
+    End Function
+
     Private Function AddPlayer(ByVal conn As VistaDBConnection, ByVal last As String, ByVal gameID As Integer, ByVal passYds As Integer) As Player
         Dim p As New Player(conn)
         p.NewPlayer()
@@ -32,10 +40,7 @@ Public Class ReportTests
     <Fact>
     Public Sub StatReportSortsByItsParameterAndShowsOnlyCheckedColumns()
         Dim conn As VistaDBConnection = NewTeamFile()
-        Dim g As New Game(conn)
-        g.NewGame()
-        g.GameDate = #9/12/2026#
-        g.Update()
+        Dim g As Game = AddGame(conn)
         AddPlayer(conn, "Able", g.ID, 90)
         AddPlayer(conn, "Baker", g.ID, 40)
         Dim window As frmReports = OpenReports(conn)
@@ -78,9 +83,7 @@ Public Class ReportTests
     Public Sub GroupByShowsForAReportWithItAfterOneWithout()
         Dim conn As VistaDBConnection = NewTeamFile()
         ' Special Teams in a Game lists the games to choose from.
-        Dim g As New Game(conn)
-        g.NewGame()
-        g.Update()
+        AddGame(conn)
         Dim window As frmReports = OpenReports(conn)
         window.lstReports.SelectedIndex = 0
         Assert.False(window.Filter1.GroupByPanel.Visible)
@@ -92,10 +95,7 @@ Public Class ReportTests
     <Fact>
     Public Sub ASecondRunSizesTheColumnsToTheirCells()
         Dim conn As VistaDBConnection = NewTeamFile()
-        Dim g As New Game(conn)
-        g.NewGame()
-        g.GameDate = #9/12/2026#
-        g.Update()
+        Dim g As Game = AddGame(conn)
         AddPlayer(conn, "Able", g.ID, 0)
         Dim window As frmReports = OpenReports(conn)
         window.lstReports.SelectedIndex = 0
@@ -133,9 +133,7 @@ Public Class ReportTests
     Public Sub ParameterViewersSetTheirValues()
         Dim conn As VistaDBConnection = NewTeamFile()
         getStatColumns()
-        Dim g As New Game(conn)
-        g.NewGame()
-        g.Update()
+        Dim g As Game = AddGame(conn)
         Dim viewer As New ReportParameterViewer()
         viewer.ReportParameter = New ReportParameter With {.ParameterType = ReportParameter.ReportParameterType.BooleanType}
         viewer.ShowReportParameter()
