@@ -54,7 +54,6 @@ Public Class ChildFormManager
     Public Sub AddChildForm(ByVal cf As Form)
         Dim ChildFormObj As IChildForm = DirectCast(cf, IChildForm)
         If ChildFormObj.AllowMultiple = True Then
-            mChildFormList.Add(cf)
             ChildFormObj.ChildFormManager = Me
             cf.MdiParent = mMDIForm
             mChildFormList.Add(cf)

@@ -225,6 +225,7 @@ Public Module CommonModule
         If Version Is Nothing Then Version = "BS"
 
         If Not Version.Trim() = "FB" Then
+            If dbOpen = True Then dbc.Close()
             Throw New WrongSportVersionException()
         End If
 

@@ -91,6 +91,9 @@ Public Class Field
     Public Overrides Sub Delete()
 
         mDataRow.Delete()
+        If mDataAdapter Is Nothing Then
+            mDataAdapter = New VistaDB.Provider.VistaDBDataAdapter("Select * from Fields where fl_id = " & -1, mConnection)
+        End If
         Dim recarray(0) As DataRow
         recarray(0) = mDataRow
         Dim cb As New VistaDB.Provider.VistaDBCommandBuilder(mDataAdapter)

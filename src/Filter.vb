@@ -212,6 +212,7 @@ Public Class Filter
         End If
 
         If mShowPlayer = True Then
+            cmbPlayers.DataSource = Nothing
             cmbPlayers.Items.Clear()
             Me.PlayerPanel.Visible = True
 
@@ -239,6 +240,7 @@ Public Class Filter
         End If
 
         If mShowOpponent = True Then
+            cmbOpponents.DataSource = Nothing
             cmbOpponents.Items.Clear()
             Me.OpponentPanel.Visible = True
 
@@ -267,6 +269,7 @@ Public Class Filter
         End If
 
         If mShowLocation = True Then
+            cmbLocations.DataSource = Nothing
             cmbLocations.Items.Clear()
             Me.LocationPanel.Visible = True
 
@@ -295,6 +298,7 @@ Public Class Filter
         End If
 
         If mShowGame = True Then
+            cmbGames.DataSource = Nothing
             cmbGames.Items.Clear()
             Me.GamePanel.Visible = True
 
@@ -325,6 +329,7 @@ Public Class Filter
         End If
 
         If mShowSeason = True Then
+            cmbSeasons.DataSource = Nothing
             cmbSeasons.Items.Clear()
             Me.SeasonPanel.Visible = True
 

@@ -87,6 +87,9 @@ Public Class Game : Inherits AppObject
         cmd.Parameters.AddWithValue("@id", ID)
         cmd.ExecuteNonQuery()
         mDataRow.Delete()
+        If mDataAdapter Is Nothing Then
+            mDataAdapter = SelectGame(-1)
+        End If
         Dim qRows(0) As DataRow
         qRows(0) = mDataRow
         Dim dbComm As VistaDBCommandBuilder = New VistaDBCommandBuilder(mDataAdapter)

@@ -90,8 +90,12 @@ Public Class GameType
 
     Public Overrides Sub Delete()
 
-        ' Uses the adapter from GetGameType or NewGameType to send the delete.
+        ' Uses the adapter from GetGameType or NewGameType, or for a row from the list a new one, to
+        ' send the delete.
         mDataRow.Delete()
+        If mDataAdapter Is Nothing Then
+            mDataAdapter = New VistaDB.Provider.VistaDBDataAdapter("Select * from GameTypes where gt_id = " & -1, mConnection)
+        End If
         Dim recarray(0) As DataRow
         recarray(0) = mDataRow
         Dim cb As New VistaDB.Provider.VistaDBCommandBuilder(mDataAdapter)

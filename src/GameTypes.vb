@@ -31,7 +31,7 @@ Public Class GameTypes
 
     Public Overrides Sub GetObjects()
 
-        If mConnection.State <> ConnectionState.Open AndAlso mConnection IsNot Nothing Then
+        If mConnection IsNot Nothing AndAlso mConnection.State <> ConnectionState.Open Then
             mConnection.Open()
         End If
 

@@ -94,6 +94,9 @@ Public Class Opponent
     Public Overrides Sub Delete()
 
         mDataRow.Delete()
+        If mDataAdapter Is Nothing Then
+            mDataAdapter = New VistaDB.Provider.VistaDBDataAdapter("Select * from Opponents where op_id = " & -1, mConnection)
+        End If
         Dim recarray(0) As DataRow
         recarray(0) = mDataRow
         Dim cb As New VistaDB.Provider.VistaDBCommandBuilder(mDataAdapter)

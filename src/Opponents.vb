@@ -32,7 +32,7 @@ Public Class Opponents
 
     Public Overrides Sub GetObjects()
 
-        If mConnection.State <> ConnectionState.Open AndAlso mConnection IsNot Nothing Then
+        If mConnection IsNot Nothing AndAlso mConnection.State <> ConnectionState.Open Then
             mConnection.Open()
         End If
 

@@ -86,6 +86,9 @@ Public Class Player : Inherits AppObject
         cmd.ExecuteNonQuery()
         ' This marks the row as deleted, and the adapter call below sends the DELETE.
         mDataRow.Delete()
+        If mDataAdapter Is Nothing Then
+            mDataAdapter = New VistaDBDataAdapter("Select * from Players where pl_id = " & -1, mConnection)
+        End If
         Dim qRows(0) As DataRow
         qRows(0) = mDataRow
         Dim dbComm As VistaDBCommandBuilder = New VistaDBCommandBuilder(mDataAdapter)

@@ -348,6 +348,18 @@ Public Class StatViewComparer
                         Return x.SortablePlayerName > y.SortablePlayerName
                     Case "PlayerName"
                         Return x.SortablePlayerName > y.SortablePlayerName
+                    Case "Game"
+                        If x.GameDate = y.GameDate Then
+                            Return x.Opponent > y.Opponent
+                        Else
+                            Return x.GameDate > y.GameDate
+                        End If
+                    Case "Season"
+                        Return x.Season > y.Season
+                    Case "Location"
+                        Return x.Location > y.Location
+                    Case "Opponent"
+                        Return x.Opponent > y.Opponent
                     Case "G"
                         Return x.G > y.G
                     Case "Yds"

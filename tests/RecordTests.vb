@@ -4,7 +4,8 @@
 ''' </summary>
 Public Class RecordTests
     ''' <summary>
-    ''' Adds "B" then "A", checks the list's order, renames the first to "C", deletes the new first.
+    ''' Adds "B" then "A", checks the list's order, renames the first to "C", deletes the new first,
+    ''' then the last one as the list gives it.
     ''' </summary>
     Private Sub AddListEditDelete(ByVal list As AppObjects, ByVal make As Func(Of String, AppObject),
                                   ByVal name As Func(Of AppObject, String), ByVal rename As Action(Of AppObject, String))
@@ -20,6 +21,9 @@ Public Class RecordTests
         list.DeleteObject(list.Item(0).ID)
         list.GetObjects()
         Assert.Equal({"C"}, Names(list, name))
+        list.Item(0).Delete()
+        list.GetObjects()
+        Assert.Equal(0, list.Count)
     End Sub
 
     Private Function Names(ByVal list As AppObjects, ByVal name As Func(Of AppObject, String)) As String()

@@ -232,6 +232,10 @@ Public Class StatViewCollectionTests
             f.SortString = "RecYds"
             f.SortAscending = False
         End Sub, True)))
+        Assert.Equal({#3/21/2026 7:00:00 PM#, #3/14/2026#, #9/6/2025#}, Dates(Rows(conn, GroupBy.ByGame, Sub(f)
+            f.SortString = "Game"
+            f.SortAscending = False
+        End Sub)))
         Dim total As StatView = up(2)
         ' Games 1 and 2 were played, game 1 by both.
         Assert.Equal({2UI, 300UI, 40UI, 30UI}, {total.G, CUInt(total.PassYds), CUInt(total.PassLong), CUInt(total.RecLong)})
