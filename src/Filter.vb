@@ -149,7 +149,7 @@ Public Class Filter
     ''' <summary>
     ''' Read only by ShowFilter when it fills the sort list.
     ''' </summary>
-    Public Property SortyByType As SortType
+    Public Property SortByType As SortType
         Get
             Return mSortByType
         End Get

@@ -37,13 +37,13 @@ Public Class Games : Inherits AppObjects
         ' Both queries share one ORDER BY, so row i of GamesInfo describes the same game as row i
         ' of Games. The joins keep every game, and a missing opponent or field comes back as
         ' DBNull.
-        Dim mDataAdapter2 As New VistaDBDataAdapter("SELECT Opponents.op_TeamName, Fields.fl_name " & _
+        Dim infoAdapter As New VistaDBDataAdapter("SELECT Opponents.op_TeamName, Fields.fl_name " & _
                                                    "FROM Opponents RIGHT JOIN Games " & _
                                                    "ON Opponents.op_id = Games.ga_Opponent_id " & _
                                                    "LEFT JOIN Fields ON Fields.fl_id = Games.ga_field_id " & _
                                                    "order by ga_date, ga_time, ga_id;", mConnection)
         mDataAdapter.Fill(mDataSet, "Games")
-        mDataAdapter2.Fill(mDataSet, "GamesInfo")
+        infoAdapter.Fill(mDataSet, "GamesInfo")
     End Sub
 
     Default Public Overrides ReadOnly Property Item(ByVal i As Integer) As AppObject

@@ -309,7 +309,7 @@ Partial Public Class frmGameStats
     End Sub
 #End Region
 
-    Private Sub txt3B_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRecYAC.TextChanged
+    Private Sub txtRecYAC_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRecYAC.TextChanged
     End Sub
 
     Private Sub Label42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -396,7 +396,7 @@ Partial Public Class frmGameStats
     ''' IChildForm.Item: True when formName is this form's MultipleFormName, so a second request
     ''' brings this window to the front.
     ''' </summary>
-    Public ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.Item
+    Public ReadOnly Property MultipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.Item
         Get
             Return formName = MultipleFormName
         End Get
@@ -410,15 +410,15 @@ Partial Public Class frmGameStats
     End Property
 #End Region
 
-    Private Sub txtFInn_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSTKR.TextChanged
+    Private Sub txtSTKR_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSTKR.TextChanged
 
     End Sub
 
-    Private Sub txtPIP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDefSacks.TextChanged
+    Private Sub txtDefSacks_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDefSacks.TextChanged
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecDrops.TextChanged
+    Private Sub txtRecDrops_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRecDrops.TextChanged
 
     End Sub
 
@@ -435,27 +435,27 @@ Partial Public Class frmGameStats
     ''' Runs when focus leaves any of the visitor quarter or overtime boxes. It does nothing until a
     ''' game is loaded.
     ''' </summary>
-    Private Sub VisitorInningLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVisitor1.Leave, txtVisitor2.Leave, txtVisitor3.Leave, txtVisitor4.Leave, txtVisitorOT.Leave
+    Private Sub VisitorQuarterLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVisitor1.Leave, txtVisitor2.Leave, txtVisitor3.Leave, txtVisitor4.Leave, txtVisitorOT.Leave
         If Not mCurrentGame Is Nothing Then
-            Dim InningValue As Integer
-            Dim InningControl As TextBox
-            InningControl = CType(sender, TextBox)
+            Dim QuarterValue As Integer
+            Dim QuarterControl As TextBox
+            QuarterControl = CType(sender, TextBox)
             Try
                 ' A blank quarter is written back as "0" so the box and the recalculated total
                 ' agree.
-                If InningControl.Text.Trim = "" Then
-                    InningValue = 0
-                    InningControl.Text = InningValue
+                If QuarterControl.Text.Trim = "" Then
+                    QuarterValue = 0
+                    QuarterControl.Text = QuarterValue
                 Else
                     ' Text that cannot convert to Integer throws here. The catch reports it,
                     ' returns focus to the box with its text selected, and exits before the total
                     ' is recalculated, so the visitor total keeps its previous value.
-                    InningValue = InningControl.Text
+                    QuarterValue = QuarterControl.Text
                 End If
             Catch ex As Exception
                 MsgBox("Error! Quarter values must be a number.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
-                InningControl.SelectAll()
-                InningControl.Focus()
+                QuarterControl.SelectAll()
+                QuarterControl.Focus()
                 Exit Sub
             End Try
             UpdateVisitorScore()
@@ -463,25 +463,25 @@ Partial Public Class frmGameStats
     End Sub
 
     ''' <summary>
-    ''' Same rules as VisitorInningLeave, applied to the home quarter and overtime boxes and ending
+    ''' Same rules as VisitorQuarterLeave, applied to the home quarter and overtime boxes and ending
     ''' in UpdateHomeScore.
     ''' </summary>
-    Private Sub HomeInningLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHome1.Leave, txtHome2.Leave, txtHome3.Leave, txtHome4.Leave, txtHomeOT.Leave
+    Private Sub HomeQuarterLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHome1.Leave, txtHome2.Leave, txtHome3.Leave, txtHome4.Leave, txtHomeOT.Leave
         If Not mCurrentGame Is Nothing Then
-            Dim InningValue As Integer
-            Dim InningControl As TextBox
-            InningControl = CType(sender, TextBox)
+            Dim QuarterValue As Integer
+            Dim QuarterControl As TextBox
+            QuarterControl = CType(sender, TextBox)
             Try
-                If InningControl.Text.Trim = "" Then
-                    InningValue = 0
-                    InningControl.Text = InningValue
+                If QuarterControl.Text.Trim = "" Then
+                    QuarterValue = 0
+                    QuarterControl.Text = QuarterValue
                 Else
-                    InningValue = InningControl.Text
+                    QuarterValue = QuarterControl.Text
                 End If
             Catch ex As Exception
                 MsgBox("Error! Quarter values must be a number.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
-                InningControl.SelectAll()
-                InningControl.Focus()
+                QuarterControl.SelectAll()
+                QuarterControl.Focus()
                 Exit Sub
             End Try
             UpdateHomeScore()

@@ -169,7 +169,7 @@ Partial Public Class frmQuickStats
     ''' IChildForm.Item: True when formName is this form's MultipleFormName, so a second request
     ''' brings this window to the front.
     ''' </summary>
-    ReadOnly Property MutipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.Item
+    ReadOnly Property MultipleFormNameExists(ByVal formName As String) As Boolean Implements IChildForm.Item
         Get
             Return formName = MultipleFormName
         End Get
@@ -221,11 +221,11 @@ Partial Public Class frmQuickStats
 
     End Sub
 
-    Private Sub KryptonLabel101_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles lblRecYPC.Paint
+    Private Sub lblRecYPC_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles lblRecYPC.Paint
 
     End Sub
 
-    Private Sub KryptonLabel97_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles lblRecLong.Paint
+    Private Sub lblRecLong_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles lblRecLong.Paint
 
     End Sub
 

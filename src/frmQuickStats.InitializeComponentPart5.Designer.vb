@@ -54,7 +54,7 @@ Partial Class frmQuickStats
         Me.Filter1.ShowSeason = True
         Me.Filter1.ShowSortBy = False
         Me.Filter1.Size = New System.Drawing.Size(625, 139)
-        Me.Filter1.SortyByType = Filter.SortType.SortByHitting
+        Me.Filter1.SortByType = Filter.SortType.SortByHitting
         Me.Filter1.StatViewFilter = Nothing
         Me.Filter1.TabIndex = 0
         Me.KryptonCheckSet1.CheckButtons.Add(Me.btnST)

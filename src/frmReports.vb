@@ -49,9 +49,9 @@ Public Class frmReports
             .ShowDate = report.FilterOptionsDate
             .ShowRefreshButton = False
             Select Case report.DataType
-                Case ReportDataType.OffensiveStat : .SortyByType = Filter.SortType.SortByOffense
-                Case ReportDataType.DefensiveStat : .SortyByType = Filter.SortType.SortByDefense
-                Case Else : .SortyByType = Filter.SortType.SortBySpecialTeams
+                Case ReportDataType.OffensiveStat : .SortByType = Filter.SortType.SortByOffense
+                Case ReportDataType.DefensiveStat : .SortByType = Filter.SortType.SortByDefense
+                Case Else : .SortByType = Filter.SortType.SortBySpecialTeams
             End Select
             .DBConn = DBConnection
             .ShowFilter()

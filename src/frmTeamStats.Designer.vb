@@ -2635,7 +2635,7 @@ Partial Class frmTeamStats
         Me.Filter1.ShowSeason = True
         Me.Filter1.ShowSortBy = False
         Me.Filter1.Size = New System.Drawing.Size(673, 135)
-        Me.Filter1.SortyByType = Filter.SortType.SortByHitting
+        Me.Filter1.SortByType = Filter.SortType.SortByHitting
         Me.Filter1.StatViewFilter = Nothing
         Me.Filter1.TabIndex = 0
         '
