@@ -62,7 +62,6 @@ Public Class ChildFormManager
             Dim form As Form
             Dim tmpForm As Form = Nothing
 
-            Dim FormType As Type = cf.GetType()
             ' For a single-instance form, an open form of the same type that IChildForm.Item
             ' reports as matching the requested form's MultipleFormName is brought to the front
             ' instead. The caller's form is then

@@ -211,7 +211,7 @@ Public Class Report
     End Property
     Public Property ReportType() As Integer
         Get
-            Return CType(mReportType, Integer)
+            Return mReportType
         End Get
         Set(ByVal Value As Integer)
             mReportType = Value
@@ -341,11 +341,8 @@ Public Class Reports
     ''' </summary>
     Public Shared Function GetReports() As Reports
         Dim reader As XmlSerializer = New XmlSerializer(GetType(Reports))
-        Dim reportList As Reports = _
-           DirectCast(reader.Deserialize(New System.Xml.XmlTextReader(My.Resources.Reports, _
+        Return DirectCast(reader.Deserialize(New System.Xml.XmlTextReader(My.Resources.Reports, _
                                 System.Xml.XmlNodeType.Document, Nothing)), Reports)
-
-        Return reportList
     End Function
 
     Public Sub New()
